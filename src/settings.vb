@@ -21,6 +21,10 @@ Public Class settings
         sFW.Text = GetParams("Windowed")
         sGodmode.Text = GetParams("Godmode")
         bSettSave.Text = GetParams("Save")
+        sFS.Checked = My.Settings.FS
+        sFSB.Checked = My.Settings.FSB
+        sFW.Checked = My.Settings.FW
+        sGodmode.Checked = My.Settings.Godmode
     End Sub
 
     Private Sub bSettSave_Click(sender As Object, e As EventArgs) Handles bSettSave.Click

@@ -29,18 +29,26 @@ Public Class LauncherTests
     <Fact>
     Public Sub SettingsStoresTheChosenModeAndGodmode()
         DalsaLio.My.Settings.FS = True
+        DalsaLio.My.Settings.FSB = False
+        DalsaLio.My.Settings.FW = False
+        DalsaLio.My.Settings.Godmode = True
         Forms.Launcher.Show()
         Forms.Launcher.bSettings.PerformClick()
         Dim s = Forms.settings
         Assert.Equal(New String() {"Paramètres", "Plein écran", "Plein écran sans bordure", "Fenêtré", "Mode dieu", "Enregistrer"},
                      New String() {s.Text, s.sFS.Text, s.sFSB.Text, s.sFW.Text, s.sGodmode.Text, s.bSettSave.Text})
+        ' Saving unchanged keeps the stored choices.
+        s.bSettSave.PerformClick()
+        Assert.True(DalsaLio.My.Settings.FS)
+        Assert.True(DalsaLio.My.Settings.Godmode)
+        Forms.Launcher.bSettings.PerformClick()
         s.sFW.Checked = True
-        s.sGodmode.Checked = True
+        s.sGodmode.Checked = False
         s.bSettSave.PerformClick()
         Assert.False(DalsaLio.My.Settings.FS)
         Assert.False(DalsaLio.My.Settings.FSB)
         Assert.True(DalsaLio.My.Settings.FW)
-        Assert.True(DalsaLio.My.Settings.Godmode)
+        Assert.False(DalsaLio.My.Settings.Godmode)
         Assert.False(s.Visible)
     End Sub
 
