@@ -6,9 +6,9 @@ Public Class Launcher
     ''' gives an empty string.
     ''' </summary>
     Public Function GetParams(ByVal Cle As String) As String
-        Dim src = File.ReadAllLines("./data/Settings.ini")
-        For i = 0 To src.Length - 1
-            Dim ligne = src(i)
+        Dim lignes = File.ReadAllLines("./data/Settings.ini")
+        For i = 0 To lignes.Length - 1
+            Dim ligne = lignes(i)
             If ligne.Split(":")(0) = Cle Then
                 Return ligne.Split(":")(1)
             End If
@@ -44,22 +44,22 @@ Public Class Launcher
     End Sub
 
     Private Sub bPlay_Click(sender As System.Object, e As System.EventArgs) Handles bPlay.Click
-        Dim a = ""
+        Dim args = ""
         If My.Settings.Godmode Then
             ' The password comes first, with a space before the mode keyword.
-            a = My.Settings.Gpasswd & " "
+            args = My.Settings.Gpasswd & " "
         End If
         If My.Settings.FS Then
-            a &= "fullscreen"
+            args &= "fullscreen"
         End If
         If My.Settings.FSB Then
-            a &= "fullscreenborder"
+            args &= "fullscreenborder"
         End If
         If My.Settings.FW Then
-            a &= "windowed"
+            args &= "windowed"
         End If
         ' Wait is False, so the launcher closes while the game keeps running.
-        Shell("game.exe " & a, AppWinStyle.MinimizedFocus, False, -1)
+        Shell("game.exe " & args, AppWinStyle.MinimizedFocus, False, -1)
         Me.Close()
     End Sub
 End Class
