@@ -3,11 +3,11 @@ Public Class settings
         ' Reread on every call, from a path relative to the working directory.
         Dim SettingsLines() As String = IO.File.ReadAllLines("./data/Settings.ini")
         For i = 0 To SettingsLines.Length - 1
-            Dim ReadP As String = SettingsLines(i)
-            If ReadP.Split(":")(0) = Cle Then
+            Dim SettingsLine As String = SettingsLines(i)
+            If SettingsLine.Split(":")(0) = Cle Then
                 ' Returns only the text between the first and second colon; keys match exactly,
                 ' case included.
-                Return ReadP.Split(":")(1)
+                Return SettingsLine.Split(":")(1)
             End If
         Next
         ' A missing key gives an empty caption.
