@@ -74,16 +74,13 @@ Public Class LauncherTests
     <Fact>
     Public Sub PlayStartsTheGameWithThePasswordAndTheMode()
         IO.File.Delete("game.log")
-        Play(godmode:=True, fullscreen:=True)
-        Play(godmode:=False, fullscreen:=False)
-        Dim deadline = Date.Now.AddSeconds(30)
-        Do Until IO.File.Exists("game.log") AndAlso IO.File.ReadAllLines("game.log").Length >= 2 OrElse Date.Now > deadline
-            Threading.Thread.Sleep(100)
-        Loop
+        Play(godmode:=True, fullscreen:=True, lines:=1)
+        Play(godmode:=False, fullscreen:=False, lines:=2)
         Assert.Equal(New String() {"motdepasse fullscreen", "windowed"}, IO.File.ReadAllLines("game.log"))
     End Sub
 
-    Private Sub Play(godmode As Boolean, fullscreen As Boolean)
+    ' Waits until the game has written its line, so that the two games' lines come in order.
+    Private Sub Play(godmode As Boolean, fullscreen As Boolean, lines As Integer)
         DalsaLio.My.Settings.Godmode = godmode
         DalsaLio.My.Settings.FS = fullscreen
         DalsaLio.My.Settings.FSB = False
@@ -92,6 +89,10 @@ Public Class LauncherTests
         l.Show()
         l.bPlay.PerformClick()
         Assert.True(l.IsDisposed)
+        Dim deadline = Date.Now.AddSeconds(30)
+        Do Until IO.File.Exists("game.log") AndAlso IO.File.ReadAllLines("game.log").Length >= lines OrElse Date.Now > deadline
+            Threading.Thread.Sleep(100)
+        Loop
     End Sub
 
     <Fact>
